@@ -1,7 +1,7 @@
 Imports System.Data.OleDb
 
 Public Class FDBFechasYHoras
-    Dim DBNombreCompleto As String = "D:\Tmp\DB_FechasMada\FechasYHoras.accdb"
+    Dim DBNombreCompleto As String = My.Settings.DBNombreCompleto
     Dim DBFraseDeConnexion As String = ("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & DBNombreCompleto & ";")
     Dim Consulta As String
     Private Sub FDBFechasYHoras_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -21,15 +21,10 @@ Public Class FDBFechasYHoras
     End Sub
 
     Private Sub BBuscar_Click(sender As System.Object, e As System.EventArgs) Handles BBuscar.Click
-        Dim Costa As String = ""
-        Dim momentoCosta As String = ""
         Dim InicioDeDatos As Date = DateTimePicker1.Value.Date
         Dim FinalDeDatos As Date = DateTimePicker2.Value.Date
-        Costa = "DateValue(FechasDatos) BETWEEN ?"
-        momentoCosta = "?"
-        ' The two ? markers form DateValue(FechasDatos) BETWEEN ? AND ?. DateValue drops the time,
-        ' so a record at 18:30 on the end day still matches.
-        Consulta = "SELECT * FROM MiDatos WHERE " & Costa & " AND " & momentoCosta & " ORDER BY FechasDatos"
+        ' DateValue drops the time, so a record at 18:30 on the end day still matches.
+        Consulta = "SELECT * FROM MiDatos WHERE DateValue(FechasDatos) BETWEEN ? AND ? ORDER BY FechasDatos"
         DGVExiste.ClearSelection()
         Dim MiConnexionDB2 As OleDbConnection = New OleDbConnection
         MiConnexionDB2.ConnectionString = DBFraseDeConnexion
